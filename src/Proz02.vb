@@ -114,13 +114,11 @@ Y As Integer, cx As Integer, cy As Integer, uFlags As UInteger) As Boolean
     Private Sub Eintrag3_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag3.KeyPress
         If e.KeyChar = Chr(Keys.Enter) Then
             ' A comma is the decimal separator, so "530.62" fails. Worked value: 455 * 1,19 =
-            ' 541,45, then * 0,98 = 530,621, rounded to 530,62. Unlike the other entries, this one
-            ' shows Loesung3 after a correct answer too.
+            ' 541,45, then * 0,98 = 530,621, rounded to 530,62.
             If Eintrag3.Text = "530,62" Then
                 MsgBox("Richtig")
                 Eintrag3.ReadOnly = True
-                Loesung3.Visible = True
-                Loesung3.Focus()
+
             ElseIf Eintrag3.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
             Else

@@ -47,29 +47,29 @@ Public Class PagesTest
     End Sub
 
     <Theory>
-    <InlineData("Proz0", 1, "Eintrag1", "2235,20", "Loesung1", False)>
-    <InlineData("Proz0", 3, "Eintrag3", "15", "Loesung3", False)>
-    <InlineData("Proz0", 5, "Eintrag5", "127,42", "Loesung5", False)>
-    <InlineData("Proz0", 7, "Eintrag7", "9,5", "Loesung7", False)>
-    <InlineData("Proz0", 9, "Eintrag9", "95", "Loesung9", False)>
-    <InlineData("Proz01", 11, "Eintrag1", "87,5", "Loesung1", False)>
-    <InlineData("Proz01", 13, "Eintrag3", "5,25", "Loesung3", False)>
-    <InlineData("Proz01", 15, "Eintrag6", "25", "Loesung5", False)>
-    <InlineData("Proz01", 17, "Eintrag8", "94,5", "Loesung7", False)>
-    <InlineData("Proz02", 19, "Eintrag1", "82", "Loesung1", False)>
-    <InlineData("Proz02", 21, "Eintrag3", "530,62", "Loesung3", True)>
-    <InlineData("Proz02", 23, "Eintrag5", "1514,1", "Loesung5", False)>
-    <InlineData("Proz02", 25, "Eintrag7", "859,42", "Loesung7", False)>
-    <InlineData("Proz02", 27, "Eintrag9", "180000", "Loesung9", False)>
-    <InlineData("Proz03", 29, "Eintrag1", "290,4", "Loesung1", False)>
-    <InlineData("Proz03", 31, "Eintrag3", "49,53", "Loesung3", False)>
-    <InlineData("Proz03", 33, "Eintrag5", "0,32", "Loesung5", False)>
-    <InlineData("Proz03", 35, "Eintrag7", "300", "Loesung7", False)>
-    <InlineData("Proz03", 37, "Eintrag10", "13,33", "Loesung9", False)>
-    <InlineData("Proz04", 39, "Eintrag2", "1800", "Loesung2", False)>
-    <InlineData("Proz04", 41, "Eintrag5", "687,5", "Loesung4", False)>
-    <InlineData("Proz04", 43, "Eintrag10", "363,20", "Loesung6", False)>
-    Public Sub Enter_checks_the_answer(page As String, task As Integer, box As String, answer As String, solution As String, solutionAfterRight As Boolean)
+    <InlineData("Proz0", 1, "Eintrag1", "2235,20", "Loesung1")>
+    <InlineData("Proz0", 3, "Eintrag3", "15", "Loesung3")>
+    <InlineData("Proz0", 5, "Eintrag5", "127,42", "Loesung5")>
+    <InlineData("Proz0", 7, "Eintrag7", "9,5", "Loesung7")>
+    <InlineData("Proz0", 9, "Eintrag9", "95", "Loesung9")>
+    <InlineData("Proz01", 11, "Eintrag1", "87,5", "Loesung1")>
+    <InlineData("Proz01", 13, "Eintrag3", "5,25", "Loesung3")>
+    <InlineData("Proz01", 15, "Eintrag6", "25", "Loesung5")>
+    <InlineData("Proz01", 17, "Eintrag8", "94,5", "Loesung7")>
+    <InlineData("Proz02", 19, "Eintrag1", "82", "Loesung1")>
+    <InlineData("Proz02", 21, "Eintrag3", "530,62", "Loesung3")>
+    <InlineData("Proz02", 23, "Eintrag5", "1514,1", "Loesung5")>
+    <InlineData("Proz02", 25, "Eintrag7", "859,42", "Loesung7")>
+    <InlineData("Proz02", 27, "Eintrag9", "180000", "Loesung9")>
+    <InlineData("Proz03", 29, "Eintrag1", "290,4", "Loesung1")>
+    <InlineData("Proz03", 31, "Eintrag3", "49,53", "Loesung3")>
+    <InlineData("Proz03", 33, "Eintrag5", "0,32", "Loesung5")>
+    <InlineData("Proz03", 35, "Eintrag7", "300", "Loesung7")>
+    <InlineData("Proz03", 37, "Eintrag10", "13,33", "Loesung9")>
+    <InlineData("Proz04", 39, "Eintrag2", "1800", "Loesung2")>
+    <InlineData("Proz04", 41, "Eintrag5", "687,5", "Loesung4")>
+    <InlineData("Proz04", 43, "Eintrag10", "363,20", "Loesung6")>
+    Public Sub Enter_checks_the_answer(page As String, task As Integer, box As String, answer As String, solution As String)
         RunUi(Sub()
                   Dim f = Show(page)
                   Click(f.Controls("Aufgabe" & task))
@@ -94,7 +94,7 @@ Public Class PagesTest
                   PressEnter(entry)
                   Assert.Equal(answer, entry.Text)
                   Assert.True(entry.ReadOnly)
-                  Assert.Equal(solutionAfterRight, f.Controls(solution).Visible)
+                  Assert.False(f.Controls(solution).Visible, "a right answer offers no " & solution)
               End Sub)
     End Sub
 
