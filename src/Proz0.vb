@@ -286,14 +286,19 @@ Public Class Proz0
 
     ''' <summary>
     ''' Starts the system calculator and keeps it above this maximized form while the pupil works.
+    ''' Where calc.exe is only a launcher that has already exited, the calculator opens as it is.
     ''' </summary>
     Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
         ' MainWindowHandle is only usable once the process has finished starting, which is why it
         ' waits first. The value -1 is HWND_TOPMOST.
         p = Process.Start("calc.exe")
-        ' müssen warten bis Anwendung im Bereitschaftsmodus ist
-        p.WaitForInputIdle()
-        ' Fenster nach vorne bringen
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Try
+            ' müssen warten bis Anwendung im Bereitschaftsmodus ist
+            p.WaitForInputIdle()
+            ' Fenster nach vorne bringen
+            SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
+        Catch ex As InvalidOperationException
+            ' An exited launcher has no window to wait for or to bring to the front.
+        End Try
     End Sub
 End Class

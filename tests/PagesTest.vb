@@ -136,6 +136,19 @@ Public Class PagesTest
                       If Not calc.HasExited Then calc.Kill()
                   End Try
               End Sub)
+
+        ' A calc.exe that only hands on and exits, as on current Windows: the click must not fail
+        ' when the launcher has exited before the program waits on it, which some of these clicks reach.
+        Dim launcher = Path.Combine(Path.GetTempPath(), "calc-launcher")
+        Directory.CreateDirectory(launcher)
+        File.Copy("/bin/true", Path.Combine(launcher, "calc.exe"), True)
+        Environment.SetEnvironmentVariable("PATH", launcher & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        RunUi(Sub()
+                  Dim f = DirectCast(Show("Proz0"), Proz0)
+                  For i = 1 To 300
+                      Click(f.Rechner)
+                  Next
+              End Sub)
     End Sub
 
     ''' <summary>The form's default instance on this thread, as the program reaches it.</summary>
