@@ -191,65 +191,45 @@ Y As Integer, cx As Integer, cy As Integer, uFlags As UInteger) As Boolean
     End Sub
 
     Private Sub Loesung1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung1.Click
-        Dim z As String
-        z = "https://www.uebungsportal.example/Prozent/Proz_Aufgabe19.pdf"
         ' With .NET Framework, Process.Start on a URL goes through the shell, so the PDF opens in
         ' the default browser or viewer.
-        Process.Start(z)
+        Process.Start("https://www.uebungsportal.example/Prozent/Proz_Aufgabe19.pdf")
     End Sub
     Private Sub Loesung2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung2.Click
-        Dim z As String
-        z = "https://www.uebungsportal.example/Prozent/Proz_Aufgabe20.pdf"
-        Process.Start(z)
+        Process.Start("https://www.uebungsportal.example/Prozent/Proz_Aufgabe20.pdf")
     End Sub
 
     Private Sub Loesung3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung3.Click
-        Dim z As String
-        z = "https://www.uebungsportal.example/Prozent/Proz_Aufgabe21.pdf"
-        Process.Start(z)
+        Process.Start("https://www.uebungsportal.example/Prozent/Proz_Aufgabe21.pdf")
     End Sub
 
     Private Sub Loesung4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung4.Click
-        Dim z As String
-        z = "https://www.uebungsportal.example/Prozent/Proz_Aufgabe22.pdf"
-        Process.Start(z)
+        Process.Start("https://www.uebungsportal.example/Prozent/Proz_Aufgabe22.pdf")
     End Sub
 
     Private Sub Loesung5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung5.Click
-        Dim z As String
-        z = "https://www.uebungsportal.example/Prozent/Proz_Aufgabe23.pdf"
-        Process.Start(z)
+        Process.Start("https://www.uebungsportal.example/Prozent/Proz_Aufgabe23.pdf")
 
     End Sub
 
     Private Sub Loesung6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung6.Click
-        Dim z As String
-        z = "https://www.uebungsportal.example/Prozent/Proz_Aufgabe24.pdf"
-        Process.Start(z)
+        Process.Start("https://www.uebungsportal.example/Prozent/Proz_Aufgabe24.pdf")
     End Sub
 
     Private Sub Loesung7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung7.Click
-        Dim z As String
-        z = "https://www.uebungsportal.example/Prozent/Proz_Aufgabe25.pdf"
-        Process.Start(z)
+        Process.Start("https://www.uebungsportal.example/Prozent/Proz_Aufgabe25.pdf")
     End Sub
 
     Private Sub Loesung8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung8.Click
-        Dim z As String
-        z = "https://www.uebungsportal.example/Prozent/Proz_Aufgabe26.pdf"
-        Process.Start(z)
+        Process.Start("https://www.uebungsportal.example/Prozent/Proz_Aufgabe26.pdf")
     End Sub
 
     Private Sub Loesung9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung9.Click
-        Dim z As String
-        z = "https://www.uebungsportal.example/Prozent/Proz_Aufgabe27.pdf"
-        Process.Start(z)
+        Process.Start("https://www.uebungsportal.example/Prozent/Proz_Aufgabe27.pdf")
     End Sub
 
     Private Sub Loesung10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loesung10.Click
-        Dim z As String
-        z = "https://www.uebungsportal.example/Prozent/Proz_Aufgabe28.pdf"
-        Process.Start(z)
+        Process.Start("https://www.uebungsportal.example/Prozent/Proz_Aufgabe28.pdf")
     End Sub
 
  
